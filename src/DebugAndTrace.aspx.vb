@@ -48,15 +48,15 @@ Public Class windows_winsxs_x86_netfx4_aspnet_webadmin_appconfig_b03f5f7f11d50a3
         Me.AppRelativeVirtualPath = "~/Windows/WinSxS/x86_netfx4-aspnet_webadmin_appconfig_b03f5f7f11d50a3a_4.0.15744." & _ 
             "161_none_3367f5e9178194d4/DebugAndTrace.aspx"
         ' Shared fields are filled on first construction only, then reused by every later request.
-        If (windows_winsxs_x86_netfx4_aspnet_webadmin_appconfig_b03f5f7f11d50a3a_4_0_15744_161_none_3367f5e9178194d4_debugandtrace_aspx.__initialized = false) Then
-            windows_winsxs_x86_netfx4_aspnet_webadmin_appconfig_b03f5f7f11d50a3a_4_0_15744_161_none_3367f5e9178194d4_debugandtrace_aspx.__stringResource = Me.ReadStringResource
+        If Not __initialized Then
+            __stringResource = Me.ReadStringResource
             ' The list has one entry, this page's own file, so only that file is tracked as a
             ' dependency.
             Dim dependencies(0) As String
             dependencies(0) = "~/Windows/WinSxS/x86_netfx4-aspnet_webadmin_appconfig_b03f5f7f11d50a3a" & _ 
                 "_4.0.15744.161_none_3367f5e9178194d4/DebugAndTrace.aspx"
-            windows_winsxs_x86_netfx4_aspnet_webadmin_appconfig_b03f5f7f11d50a3a_4_0_15744_161_none_3367f5e9178194d4_debugandtrace_aspx.__fileDependencies = CObj(GetWrappedFileDependencies(dependencies))
-            windows_winsxs_x86_netfx4_aspnet_webadmin_appconfig_b03f5f7f11d50a3a_4_0_15744_161_none_3367f5e9178194d4_debugandtrace_aspx.__initialized = true
+            __fileDependencies = GetWrappedFileDependencies(dependencies)
+            __initialized = true
         End If
     End Sub
     
@@ -64,9 +64,9 @@ Public Class windows_winsxs_x86_netfx4_aspnet_webadmin_appconfig_b03f5f7f11d50a3
     Protected Overrides Sub FrameworkInitialize()
         MyBase.FrameworkInitialize
         ' Set before __BuildControlTree, which reads its literal text through this pointer.
-        Me.SetStringResourcePointer(windows_winsxs_x86_netfx4_aspnet_webadmin_appconfig_b03f5f7f11d50a3a_4_0_15744_161_none_3367f5e9178194d4_debugandtrace_aspx.__stringResource, 0)
+        Me.SetStringResourcePointer(__stringResource, 0)
         Me.__BuildControlTree(Me)
-        Me.AddWrappedFileDependencies(windows_winsxs_x86_netfx4_aspnet_webadmin_appconfig_b03f5f7f11d50a3a_4_0_15744_161_none_3367f5e9178194d4_debugandtrace_aspx.__fileDependencies)
+        Me.AddWrappedFileDependencies(__fileDependencies)
         ' Enables request validation for this request's form, query and cookie values.
         Me.Request.ValidateInput
     End Sub

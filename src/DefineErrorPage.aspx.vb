@@ -50,24 +50,24 @@ Public Class windows_winsxs_x86_netfx4_aspnet_webadmin_appconfig_b03f5f7f11d50a3
             "161_none_3367f5e9178194d4/DefineErrorPage.aspx"
         ' Only the first instance of this type fills the shared fields. Later instances reuse the
         ' same resource and dependency list.
-        If (windows_winsxs_x86_netfx4_aspnet_webadmin_appconfig_b03f5f7f11d50a3a_4_0_15744_161_none_3367f5e9178194d4_defineerrorpage_aspx.__initialized = false) Then
-            windows_winsxs_x86_netfx4_aspnet_webadmin_appconfig_b03f5f7f11d50a3a_4_0_15744_161_none_3367f5e9178194d4_defineerrorpage_aspx.__stringResource = Me.ReadStringResource
+        If Not __initialized Then
+            __stringResource = Me.ReadStringResource
             Dim dependencies(0) As String
             dependencies(0) = "~/Windows/WinSxS/x86_netfx4-aspnet_webadmin_appconfig_b03f5f7f11d50a3a" & _ 
                 "_4.0.15744.161_none_3367f5e9178194d4/DefineErrorPage.aspx"
-            windows_winsxs_x86_netfx4_aspnet_webadmin_appconfig_b03f5f7f11d50a3a_4_0_15744_161_none_3367f5e9178194d4_defineerrorpage_aspx.__fileDependencies = CObj(GetWrappedFileDependencies(dependencies))
-            windows_winsxs_x86_netfx4_aspnet_webadmin_appconfig_b03f5f7f11d50a3a_4_0_15744_161_none_3367f5e9178194d4_defineerrorpage_aspx.__initialized = true
+            __fileDependencies = GetWrappedFileDependencies(dependencies)
+            __initialized = true
         End If
     End Sub
     
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub FrameworkInitialize()
         MyBase.FrameworkInitialize
-        Me.SetStringResourcePointer(windows_winsxs_x86_netfx4_aspnet_webadmin_appconfig_b03f5f7f11d50a3a_4_0_15744_161_none_3367f5e9178194d4_defineerrorpage_aspx.__stringResource, 0)
+        Me.SetStringResourcePointer(__stringResource, 0)
         ' The resource pointer has to be set first, because the literal control built here reads
         ' its text from it.
         Me.__BuildControlTree(Me)
-        Me.AddWrappedFileDependencies(windows_winsxs_x86_netfx4_aspnet_webadmin_appconfig_b03f5f7f11d50a3a_4_0_15744_161_none_3367f5e9178194d4_defineerrorpage_aspx.__fileDependencies)
+        Me.AddWrappedFileDependencies(__fileDependencies)
         ' This turns request validation on, so form, query and cookie values are checked when they
         ' are read.
         Me.Request.ValidateInput

@@ -46,13 +46,13 @@ Public Class windows_winsxs_x86_netfx4_aspnet_webadmin_appconfig_b03f5f7f11d50a3
             "161_none_3367f5e9178194d4/ManageAppSettings.aspx"
         ' Only the first instance stores the shared resource and dependencies. Every later
         ' instance skips this block.
-        If (windows_winsxs_x86_netfx4_aspnet_webadmin_appconfig_b03f5f7f11d50a3a_4_0_15744_161_none_3367f5e9178194d4_manageappsettings_aspx.__initialized = false) Then
-            windows_winsxs_x86_netfx4_aspnet_webadmin_appconfig_b03f5f7f11d50a3a_4_0_15744_161_none_3367f5e9178194d4_manageappsettings_aspx.__stringResource = Me.ReadStringResource
+        If Not __initialized Then
+            __stringResource = Me.ReadStringResource
             Dim dependencies(0) As String
             dependencies(0) = "~/Windows/WinSxS/x86_netfx4-aspnet_webadmin_appconfig_b03f5f7f11d50a3a" & _ 
                 "_4.0.15744.161_none_3367f5e9178194d4/ManageAppSettings.aspx"
-            windows_winsxs_x86_netfx4_aspnet_webadmin_appconfig_b03f5f7f11d50a3a_4_0_15744_161_none_3367f5e9178194d4_manageappsettings_aspx.__fileDependencies = CObj(GetWrappedFileDependencies(dependencies))
-            windows_winsxs_x86_netfx4_aspnet_webadmin_appconfig_b03f5f7f11d50a3a_4_0_15744_161_none_3367f5e9178194d4_manageappsettings_aspx.__initialized = true
+            __fileDependencies = GetWrappedFileDependencies(dependencies)
+            __initialized = true
         End If
     End Sub
     
@@ -61,9 +61,9 @@ Public Class windows_winsxs_x86_netfx4_aspnet_webadmin_appconfig_b03f5f7f11d50a3
         MyBase.FrameworkInitialize
         ' The pointer has to be in place before the tree is built, or the literal has no text to
         ' read.
-        Me.SetStringResourcePointer(windows_winsxs_x86_netfx4_aspnet_webadmin_appconfig_b03f5f7f11d50a3a_4_0_15744_161_none_3367f5e9178194d4_manageappsettings_aspx.__stringResource, 0)
+        Me.SetStringResourcePointer(__stringResource, 0)
         Me.__BuildControlTree(Me)
-        Me.AddWrappedFileDependencies(windows_winsxs_x86_netfx4_aspnet_webadmin_appconfig_b03f5f7f11d50a3a_4_0_15744_161_none_3367f5e9178194d4_manageappsettings_aspx.__fileDependencies)
+        Me.AddWrappedFileDependencies(__fileDependencies)
         ' Request validation is turned on here for form, query and cookie input.
         Me.Request.ValidateInput
     End Sub

@@ -49,13 +49,13 @@ Public Class windows_winsxs_x86_netfx4_aspnet_webadmin_appconfig_b03f5f7f11d50a3
             "161_none_3367f5e9178194d4/SmtpSettings.aspx"
         ' Filled once per type by the first instance. After that the shared resource and
         ' dependency list are reused.
-        If (windows_winsxs_x86_netfx4_aspnet_webadmin_appconfig_b03f5f7f11d50a3a_4_0_15744_161_none_3367f5e9178194d4_smtpsettings_aspx.__initialized = false) Then
-            windows_winsxs_x86_netfx4_aspnet_webadmin_appconfig_b03f5f7f11d50a3a_4_0_15744_161_none_3367f5e9178194d4_smtpsettings_aspx.__stringResource = Me.ReadStringResource
+        If Not __initialized Then
+            __stringResource = Me.ReadStringResource
             Dim dependencies(0) As String
             dependencies(0) = "~/Windows/WinSxS/x86_netfx4-aspnet_webadmin_appconfig_b03f5f7f11d50a3a" & _ 
                 "_4.0.15744.161_none_3367f5e9178194d4/SmtpSettings.aspx"
-            windows_winsxs_x86_netfx4_aspnet_webadmin_appconfig_b03f5f7f11d50a3a_4_0_15744_161_none_3367f5e9178194d4_smtpsettings_aspx.__fileDependencies = CObj(GetWrappedFileDependencies(dependencies))
-            windows_winsxs_x86_netfx4_aspnet_webadmin_appconfig_b03f5f7f11d50a3a_4_0_15744_161_none_3367f5e9178194d4_smtpsettings_aspx.__initialized = true
+            __fileDependencies = GetWrappedFileDependencies(dependencies)
+            __initialized = true
         End If
     End Sub
     
@@ -64,9 +64,9 @@ Public Class windows_winsxs_x86_netfx4_aspnet_webadmin_appconfig_b03f5f7f11d50a3
         MyBase.FrameworkInitialize
         ' Must precede __BuildControlTree, since the literal control reads its text through this
         ' pointer.
-        Me.SetStringResourcePointer(windows_winsxs_x86_netfx4_aspnet_webadmin_appconfig_b03f5f7f11d50a3a_4_0_15744_161_none_3367f5e9178194d4_smtpsettings_aspx.__stringResource, 0)
+        Me.SetStringResourcePointer(__stringResource, 0)
         Me.__BuildControlTree(Me)
-        Me.AddWrappedFileDependencies(windows_winsxs_x86_netfx4_aspnet_webadmin_appconfig_b03f5f7f11d50a3a_4_0_15744_161_none_3367f5e9178194d4_smtpsettings_aspx.__fileDependencies)
+        Me.AddWrappedFileDependencies(__fileDependencies)
         ' Turns request validation on, so posted and query values are checked when accessed.
         Me.Request.ValidateInput
     End Sub
